@@ -1,4 +1,46 @@
+Imports System.IO
+
 Public Class SendTests
+    Private ReadOnly Mailbox As String = Environment.GetEnvironmentVariable("MAILBOX")
+
+    Private Function Received(before As String()) As String
+        Dim added = Directory.GetFiles(Mailbox).Except(before).ToArray()
+        Assert.Single(added)
+        Return File.ReadAllText(added(0))
+    End Function
+
+    <Fact>
+    Sub SendsToTheProvidersServer()
+        Dim before = Directory.GetFiles(Mailbox)
+        Dim form = LogIn("tester", "secret", 2)
+        form.T00.Text = "friend@example.org"
+        form.Subject0.Text = "Greetings"
+        form.Body.Text = "Hello from the editor"
+        form.Send0.PerformClick()
+        Dim mail = Received(before)
+        Assert.Matches("(?m)^From: tester@gmail.com\r?$", mail)
+        Assert.Matches("(?m)^To: friend@example.org\r?$", mail)
+        Assert.Matches("(?m)^Subject: Greetings\r?$", mail)
+        Assert.Matches("(?m)^Content-Type: text/html", mail)
+        Assert.Matches("<p[^>]*>Hello from the editor</p><p[^>]*> Sent By Zen Turbo Box</p>", mail)
+        Assert.Equal("Sent", form.Sent.Text)
+    End Sub
+
+    <Fact>
+    Sub CarriesThePickedAttachment()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "notes.tbe")
+        File.WriteAllText(path, "attached words")
+        Dim before = Directory.GetFiles(Mailbox)
+        Dim form = LogIn("tester", "secret", 0)
+        form.T00.Text = "friend@example.org"
+        Answer(TypeFileName(path))
+        form.Attachments.PerformClick()
+        form.Send0.PerformClick()
+        Dim mail = Received(before)
+        Assert.Matches("(?im)^content-disposition: attachment; filename=notes.tbe\r?$", mail)
+        Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("attached words")), mail)
+    End Sub
+
     <Fact>
     Sub HtmlHoldsTheFormattedText()
         Dim box As New RichTextBox With {.Text = "plain bold"}

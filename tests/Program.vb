@@ -1,0 +1,52 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Joins the form as the program does, and answers its modal dialogs as a user would.
+Module Program
+    Private Class App
+        Inherits Global.TurboBox.My.MyApplication
+        Function Start() As Global.TurboBox.TurboBox
+            OnCreateMainForm()
+            MainForm.Show()
+            Return MainForm
+        End Function
+    End Class
+
+    ' The TurboBox form that My.Application creates at start, shown so that Load runs. The form of an
+    ' earlier test is disposed first, so each start makes a new one.
+    Function Start() As Global.TurboBox.TurboBox
+        Global.TurboBox.My.MyProject.Forms.TurboBox = Nothing
+        Return New App().Start()
+    End Function
+
+    Function LogIn(user As String, password As String, provider As Integer) As Global.TurboBox.TurboBox
+        Dim form = Start()
+        form.Username0.Text = user
+        form.Password0.Text = password
+        form.Domain.SelectedIndex = provider
+        form.Login.PerformClick()
+        Return form
+    End Function
+
+    ' Runs answer on the next modal dialog that opens (Mono's dialogs are managed forms).
+    Sub Answer(answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each dialog As Form In Application.OpenForms
+                                       If dialog.Modal Then
+                                           timer.Dispose()
+                                           answer(dialog)
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ' A file dialog's answer: type path into the file name box and accept.
+    Function TypeFileName(path As String) As Action(Of Form)
+        Return Sub(dialog)
+                   dialog.Controls.OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   dialog.AcceptButton.PerformClick()
+               End Sub
+    End Function
+End Module
