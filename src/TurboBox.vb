@@ -283,4 +283,15 @@ Public Class TurboBox
             Me.Show()
         End If
     End Sub
+
+    Private Sub Openc_Click(sender As Object, e As EventArgs) Handles Openc.Click
+        Me.Show()
+    End Sub
+
+    Private Sub Exitc_Click(sender As Object, e As EventArgs) Handles Exitc.Click
+        ' Closing the main form ends My.Application, which saves My.Settings. The tray icon goes first:
+        ' Mono leaves it out of the form's components, and removing it at finalization fails.
+        NotifyIcon.Visible = False
+        Me.Close()
+    End Sub
 End Class

@@ -27,6 +27,12 @@ Module Program
         Return form
     End Function
 
+    ' A click on the tray icon, raised by the NotifyIcon as the notification area does.
+    Sub ClickTray(form As Global.TurboBox.TurboBox, button As MouseButtons, Optional raise As String = "OnMouseClick")
+        GetType(NotifyIcon).GetMethod(raise, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(form.NotifyIcon, {New MouseEventArgs(button, 1, 0, 0, 0)})
+    End Sub
+
     ' Runs answer on the next modal dialog that opens (Mono's dialogs are managed forms).
     Sub Answer(answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 200}
