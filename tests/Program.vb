@@ -18,19 +18,25 @@ Module Program
         Return New App().Start()
     End Function
 
-    Function LogIn(user As String, password As String, provider As Integer) As Global.TurboBox.TurboBox
+    Function LogIn(user As String, password As String, provider As Integer, Optional remember As Boolean = False) As Global.TurboBox.TurboBox
         Dim form = Start()
         form.Username0.Text = user
         form.Password0.Text = password
         form.Domain.SelectedIndex = provider
+        form.RememberMe.Checked = remember
         form.Login.PerformClick()
         Return form
     End Function
 
+    ' Raises an event through the control's own protected or private On... method.
+    Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(target, {e})
+    End Sub
+
     ' A click on the tray icon, raised by the NotifyIcon as the notification area does.
-    Sub ClickTray(form As Global.TurboBox.TurboBox, button As MouseButtons, Optional raise As String = "OnMouseClick")
-        GetType(NotifyIcon).GetMethod(raise, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(form.NotifyIcon, {New MouseEventArgs(button, 1, 0, 0, 0)})
+    Sub ClickTray(form As Global.TurboBox.TurboBox, button As MouseButtons, Optional method As String = "OnMouseClick")
+        Raise(form.NotifyIcon, method, New MouseEventArgs(button, 1, 0, 0, 0))
     End Sub
 
     ' Runs answer on the next modal dialog that opens (Mono's dialogs are managed forms).
@@ -46,6 +52,10 @@ Module Program
                                    Next
                                End Sub
         timer.Start()
+    End Sub
+
+    Sub Press(dialog As Form, button As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
     End Sub
 
     ' A file dialog's answer: type path into the file name box and accept.

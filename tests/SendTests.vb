@@ -11,19 +11,21 @@ Public Class SendTests
 
     <Fact>
     Sub SendsToTheProvidersServer()
-        Dim before = Directory.GetFiles(Mailbox)
-        Dim form = LogIn("tester", "secret", 2)
-        form.T00.Text = "friend@example.org"
-        form.Subject0.Text = "Greetings"
-        form.Body.Text = "Hello from the editor"
-        form.Send0.PerformClick()
-        Dim mail = Received(before)
-        Assert.Matches("(?m)^From: tester@gmail.com\r?$", mail)
-        Assert.Matches("(?m)^To: friend@example.org\r?$", mail)
-        Assert.Matches("(?m)^Subject: Greetings\r?$", mail)
-        Assert.Matches("(?m)^Content-Type: text/html", mail)
-        Assert.Matches("<p[^>]*>Hello from the editor</p><p[^>]*> Sent By Zen Turbo Box</p>", mail)
-        Assert.Equal("Sent", form.Sent.Text)
+        For Each provider In {0, 1, 2, 3}
+            Dim before = Directory.GetFiles(Mailbox)
+            Dim form = LogIn("tester", "secret", provider)
+            form.T00.Text = "friend@example.org"
+            form.Subject0.Text = "Greetings"
+            form.Body.Text = "Hello from the editor"
+            form.Send0.PerformClick()
+            Dim mail = Received(before)
+            Assert.Matches("(?m)^From: tester" & form.Domain.Items(provider) & "\r?$", mail)
+            Assert.Matches("(?m)^To: friend@example.org\r?$", mail)
+            Assert.Matches("(?m)^Subject: Greetings\r?$", mail)
+            Assert.Matches("(?m)^Content-Type: text/html", mail)
+            Assert.Matches("<p[^>]*>Hello from the editor</p><p[^>]*> Sent By Zen Turbo Box</p>", mail)
+            Assert.Equal("Sent", form.Sent.Text)
+        Next
     End Sub
 
     <Fact>
