@@ -26,6 +26,7 @@ Public Class TrayTests
     Sub ExitClosesTheForm()
         Dim form = Start()
         form.Exitc.PerformClick()
+        Assert.False(form.NotifyIcon.Visible)
         Assert.True(form.IsDisposed)
     End Sub
 End Class
