@@ -29,7 +29,6 @@ class Mailbox:
 context = ssl.create_default_context(ssl.Purpose.CLIENT_AUTH)
 context.set_ciphers("DEFAULT:@SECLEVEL=0")
 context.load_cert_chain(cert, key)
-os.makedirs(mailbox, exist_ok=True)
 controller = Controller(Mailbox(), hostname="127.0.0.1", port=587, tls_context=context, require_starttls=True,
                         authenticator=authenticate, auth_require_tls=True)
 controller.start()
