@@ -23,10 +23,30 @@ Public Class TrayTests
     End Sub
 
     <Fact>
-    Sub ExitClosesTheForm()
-        Dim form = Start()
-        form.Exitc.PerformClick()
+    Sub ExitEndsTheProgramAndSavesTheRememberedLogin()
+        Dim app = Global.TurboBox.My.MyProject.Application
+        Dim user = "tester" & Date.Now.Ticks
+        Dim form As Global.TurboBox.TurboBox = Nothing, closed = False
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   timer.Dispose()
+                                   form = Global.TurboBox.My.MyProject.Forms.TurboBox
+                                   form.Username0.Text = user
+                                   form.Password0.Text = "secret"
+                                   form.Domain.SelectedIndex = 2
+                                   form.RememberMe.Checked = True
+                                   form.Login.PerformClick()
+                                   form.Exitc.PerformClick()
+                                   closed = form.IsDisposed
+                                   If Not closed Then form.Dispose()
+                               End Sub
+        Global.TurboBox.My.MyProject.Forms.TurboBox = Nothing
+        timer.Start()
+        app.Run({})
         Assert.False(form.NotifyIcon.Visible)
-        Assert.True(form.IsDisposed)
+        Assert.True(closed)
+        Global.TurboBox.My.MySettings.Default.Reload()
+        Assert.Equal(user, Global.TurboBox.My.MySettings.Default.c1)
+        Global.TurboBox.My.MySettings.Default.c = 0
     End Sub
 End Class
