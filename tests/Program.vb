@@ -19,7 +19,10 @@ Module Program
     End Function
 
     Function LogIn(user As String, password As String, provider As Integer, Optional remember As Boolean = False) As Global.TurboBox.TurboBox
-        Dim form = Start()
+        Return LogIn(Start(), user, password, provider, remember)
+    End Function
+
+    Function LogIn(form As Global.TurboBox.TurboBox, user As String, password As String, provider As Integer, remember As Boolean) As Global.TurboBox.TurboBox
         form.Username0.Text = user
         form.Password0.Text = password
         form.Domain.SelectedIndex = provider

@@ -30,12 +30,7 @@ Public Class TrayTests
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    timer.Dispose()
-                                   form = Global.TurboBox.My.MyProject.Forms.TurboBox
-                                   form.Username0.Text = user
-                                   form.Password0.Text = "secret"
-                                   form.Domain.SelectedIndex = 2
-                                   form.RememberMe.Checked = True
-                                   form.Login.PerformClick()
+                                   form = LogIn(Global.TurboBox.My.MyProject.Forms.TurboBox, user, "secret", 2, True)
                                    form.Exitc.PerformClick()
                                    closed = form.IsDisposed
                                    If Not closed Then form.Dispose()
