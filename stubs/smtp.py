@@ -15,7 +15,7 @@ with open(os.path.join(os.path.dirname(os.path.abspath(__file__)), "accounts")) 
 def authenticate(server, session, envelope, mechanism, auth_data):
     ok = isinstance(auth_data, LoginPassword) and \
         accounts.get(auth_data.login.decode()) == auth_data.password.decode()
-    return AuthResult(success=ok)
+    return AuthResult(success=ok, handled=False)
 
 
 class Mailbox:
