@@ -141,11 +141,14 @@ Public Class TurboBox
 
     Private Sub Send0_Click(sender As Object, e As EventArgs) Handles Send0.Click
         Me.Cursor = Cursors.WaitCursor
-        ' The footer goes into the editor before its RTF is read, so it stays there and is added
-        ' again on each send.
-        Body.Text = Body.Text & vbNewLine & " Sent By Zen Turbo Box"
+        ' The footer is appended to the editor only while its RTF is read and then taken out again,
+        ' so the formatting is kept and the footer goes once with each message.
+        Dim TextEnd As Integer = Body.TextLength
+        Body.AppendText(vbNewLine & " Sent By Zen Turbo Box")
         Dim h As Html = New Html()
         h.rtf = Body.Rtf()
+        Body.Select(TextEnd, Body.TextLength - TextEnd)
+        Body.SelectedText = ""
         Dim mail As New System.Net.Mail.MailMessage()
         mail.Subject = Subject0.Text
         mail.To.Add(T00.Text)

@@ -17,14 +17,17 @@ Public Class SendTests
             form.T00.Text = "friend@example.org"
             form.Subject0.Text = "Greetings"
             form.Body.Text = "Hello from the editor"
+            form.Body.Select(0, 5)
+            form.Body.SelectionFont = New Font(form.Body.Font, FontStyle.Bold)
             form.Send0.PerformClick()
             Dim mail = Received(before)
             Assert.Matches("(?m)^From: tester" & form.Domain.Items(provider) & "\r?$", mail)
             Assert.Matches("(?m)^To: friend@example.org\r?$", mail)
             Assert.Matches("(?m)^Subject: Greetings\r?$", mail)
             Assert.Matches("(?m)^Content-Type: text/html", mail)
-            Assert.Matches("<p[^>]*>Hello from the editor</p><p[^>]*> Sent By Zen Turbo Box</p>", mail)
+            Assert.Matches("<p[^>]*><(b|strong)>Hello</\1> from the editor</p><p[^>]*> Sent By Zen Turbo Box</p>", mail)
             Assert.Equal("Sent", form.Sent.Text)
+            Assert.Equal("Hello from the editor", form.Body.Text)
         Next
     End Sub
 
