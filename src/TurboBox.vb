@@ -150,55 +150,61 @@ Public Class TurboBox
         Body.Select(TextEnd, Body.TextLength - TextEnd)
         Body.SelectedText = ""
         Dim mail As New System.Net.Mail.MailMessage()
-        mail.Subject = Subject0.Text
-        mail.To.Add(T00.Text)
-        mail.From = New MailAddress(Username1 & Domain1)
-        mail.IsBodyHtml = True
-        mail.Body = h.html
-        ' Paths are only ever added, never removed, so every file picked this session goes with
-        ' every later message.
-        For Each FilePath As String In AttachmentsPaths
-            mail.Attachments.Add(New System.Net.Mail.Attachment(FilePath))
-        Next
-        ' With no provider chosen at login nothing is sent and Sent keeps its text.
-        If Domain1 = "@outlook.com" Then
+        Try
+            mail.Subject = Subject0.Text
+            mail.To.Add(T00.Text)
+            mail.From = New MailAddress(Username1 & Domain1)
+            mail.IsBodyHtml = True
+            mail.Body = h.html
+            ' Paths are only ever added, never removed, so every file picked this session goes with
+            ' every later message.
+            For Each FilePath As String In AttachmentsPaths
+                mail.Attachments.Add(New System.Net.Mail.Attachment(FilePath))
+            Next
+            ' With no provider chosen at login nothing is sent and Sent keeps its text.
+            If Domain1 = "@outlook.com" Then
 
-            Dim SmtpServer As New SmtpClient("smtp.live.com")
-            SmtpServer.EnableSsl = True
-            SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-            ' 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
-            SmtpServer.Port = "587"
-            SmtpServer.Send(mail)
-            Sent.Text = "Sent"
+                Dim SmtpServer As New SmtpClient("smtp.live.com")
+                SmtpServer.EnableSsl = True
+                SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
+                ' 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
+                SmtpServer.Port = "587"
+                SmtpServer.Send(mail)
+                Sent.Text = "Sent"
 
-        ElseIf Domain1 = "@hotmail.com" Then
-            Dim SmtpServer As New SmtpClient("smtp.live.com")
-            SmtpServer.EnableSsl = True
-            SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-            SmtpServer.Port = "587"
-            SmtpServer.Send(mail)
-            Sent.Text = "Sent"
+            ElseIf Domain1 = "@hotmail.com" Then
+                Dim SmtpServer As New SmtpClient("smtp.live.com")
+                SmtpServer.EnableSsl = True
+                SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
+                SmtpServer.Port = "587"
+                SmtpServer.Send(mail)
+                Sent.Text = "Sent"
 
-        ElseIf Domain1 = "@gmail.com" Then
-
-
-            Dim SmtpServer As New SmtpClient("smtp.gmail.com")
-            SmtpServer.EnableSsl = True
-            SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-            SmtpServer.Port = "587"
-            SmtpServer.Send(mail)
-            Sent.Text = "Sent"
-
-        ElseIf Domain1 = "@yahoo.com" Then
+            ElseIf Domain1 = "@gmail.com" Then
 
 
-            Dim SmtpServer As New SmtpClient("smtp.mail.yahoo.com")
-            SmtpServer.EnableSsl = True
-            SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-            SmtpServer.Port = "587"
-            SmtpServer.Send(mail)
-            Sent.Text = "Sent"
-        End If
+                Dim SmtpServer As New SmtpClient("smtp.gmail.com")
+                SmtpServer.EnableSsl = True
+                SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
+                SmtpServer.Port = "587"
+                SmtpServer.Send(mail)
+                Sent.Text = "Sent"
+
+            ElseIf Domain1 = "@yahoo.com" Then
+
+
+                Dim SmtpServer As New SmtpClient("smtp.mail.yahoo.com")
+                SmtpServer.EnableSsl = True
+                SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
+                SmtpServer.Port = "587"
+                SmtpServer.Send(mail)
+                Sent.Text = "Sent"
+            End If
+        Catch ex As Exception
+            ' A wrong password, an unreachable server or a bad address ends here.
+            Sent.Text = "Not Sent"
+        End Try
+        mail.Dispose()
         Me.Cursor = Cursors.Arrow
     End Sub
 

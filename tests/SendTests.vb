@@ -29,6 +29,12 @@ Public Class SendTests
             Assert.Equal("Sent", form.Sent.Text)
             Assert.Equal("Hello from the editor", form.Body.Text)
         Next
+        ' A wrong password: nothing goes out, and the form says so.
+        Dim refused = LogIn("tester", "wrong", 2)
+        refused.T00.Text = "friend@example.org"
+        refused.Send0.PerformClick()
+        Assert.Equal("Not Sent", refused.Sent.Text)
+        Assert.Equal(Cursors.Arrow, refused.Cursor)
     End Sub
 
     <Fact>
