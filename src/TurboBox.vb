@@ -137,6 +137,7 @@ Public Class TurboBox
         Subject0.Clear()
         T00.Clear()
         Body.Clear()
+        AttachmentsPaths.Clear()
     End Sub
 
     Private Sub Send0_Click(sender As Object, e As EventArgs) Handles Send0.Click
@@ -156,8 +157,7 @@ Public Class TurboBox
             mail.From = New MailAddress(Username1 & Domain1)
             mail.IsBodyHtml = True
             mail.Body = h.html
-            ' Paths are only ever added, never removed, so every file picked this session goes with
-            ' every later message.
+            ' Files picked since log in or since the last message that went out go with this one.
             For Each FilePath As String In AttachmentsPaths
                 mail.Attachments.Add(New System.Net.Mail.Attachment(FilePath))
             Next
@@ -200,6 +200,7 @@ Public Class TurboBox
                 SmtpServer.Send(mail)
                 Sent.Text = "Sent"
             End If
+            AttachmentsPaths.Clear()
         Catch ex As Exception
             ' A wrong password, an unreachable server or a bad address ends here.
             Sent.Text = "Not Sent"

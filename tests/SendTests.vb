@@ -50,6 +50,18 @@ Public Class SendTests
         Dim mail = Received(before)
         Assert.Matches("(?im)^content-disposition: attachment; filename=notes.tbe\r?$", mail)
         Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("attached words")), mail)
+        ' It goes once; a file picked and then left by logging out goes with no later message.
+        For Each logOut In {False, True}
+            If logOut Then
+                Answer(TypeFileName(path))
+                form.Attachments.PerformClick()
+                form.Logout.PerformClick()
+                LogIn(form, "tester", "secret", 0, False).T00.Text = "friend@example.org"
+            End If
+            before = Directory.GetFiles(Mailbox)
+            form.Send0.PerformClick()
+            Assert.DoesNotMatch("(?i)content-disposition: attachment", Received(before))
+        Next
     End Sub
 
     <Fact>
