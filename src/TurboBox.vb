@@ -247,8 +247,12 @@ Public Class TurboBox
 
     Private Sub Open_Click(sender As Object, e As EventArgs) Handles Open.Click
         If OpenFileDialog.ShowDialog() = DialogResult.OK Then
-            ' LoadFile expects RTF, matching what Save writes.
-            Body.LoadFile(OpenFileDialog.FileName)
+            ' LoadFile expects RTF, matching what Save writes; a file that is not RTF opens as plain text.
+            Try
+                Body.LoadFile(OpenFileDialog.FileName)
+            Catch ex As ArgumentException
+                Body.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
+            End Try
         End If
     End Sub
 
