@@ -168,7 +168,7 @@ Public Class TurboBox
                 SmtpServer.EnableSsl = True
                 SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
                 ' 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
-                SmtpServer.Port = "587"
+                SmtpServer.Port = 587
                 SmtpServer.Send(mail)
                 Sent.Text = "Sent"
 
@@ -176,7 +176,7 @@ Public Class TurboBox
                 Dim SmtpServer As New SmtpClient("smtp.live.com")
                 SmtpServer.EnableSsl = True
                 SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-                SmtpServer.Port = "587"
+                SmtpServer.Port = 587
                 SmtpServer.Send(mail)
                 Sent.Text = "Sent"
 
@@ -186,7 +186,7 @@ Public Class TurboBox
                 Dim SmtpServer As New SmtpClient("smtp.gmail.com")
                 SmtpServer.EnableSsl = True
                 SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-                SmtpServer.Port = "587"
+                SmtpServer.Port = 587
                 SmtpServer.Send(mail)
                 Sent.Text = "Sent"
 
@@ -196,7 +196,7 @@ Public Class TurboBox
                 Dim SmtpServer As New SmtpClient("smtp.mail.yahoo.com")
                 SmtpServer.EnableSsl = True
                 SmtpServer.Credentials = New System.Net.NetworkCredential(Username1, Password1)
-                SmtpServer.Port = "587"
+                SmtpServer.Port = 587
                 SmtpServer.Send(mail)
                 Sent.Text = "Sent"
             End If
