@@ -264,22 +264,19 @@ Public Class TurboBox
     End Sub
 
     Private Sub FontFormat_Click(sender As Object, e As EventArgs) Handles FontFormat.Click
-        Dim result As DialogResult = FontDialog.ShowDialog()
-        If (result <> DialogResult.Cancel) Then
+        If FontDialog.ShowDialog() <> DialogResult.Cancel Then
             Body.SelectionFont = FontDialog.Font
         End If
     End Sub
 
     Private Sub FontColor_Click(sender As Object, e As EventArgs) Handles FontColor.Click
-        Dim result As DialogResult = ColorDialog.ShowDialog()
-        If (result <> DialogResult.Cancel) Then
+        If ColorDialog.ShowDialog() <> DialogResult.Cancel Then
             Body.SelectionColor = ColorDialog.Color
         End If
     End Sub
 
     Private Sub Attachments_Click(sender As Object, e As EventArgs) Handles Attachments.Click
-        Dim Res As DialogResult = OpenFileDialogA.ShowDialog()
-        If Res = DialogResult.OK Then
+        If OpenFileDialogA.ShowDialog() = DialogResult.OK Then
             ' This dialog lists only .tbe files by default. The same file picked twice is attached
             ' twice.
             AttachmentsPaths.Add(OpenFileDialogA.FileName())
